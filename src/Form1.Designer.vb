@@ -1,6 +1,21 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1991,4 +2006,59 @@ Partial Class Form1
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents ALV As System.Windows.Forms.ListView
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents CloseButton As System.Windows.Forms.PictureBox
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CountLabel As System.Windows.Forms.Label
+    Friend WithEvents CuText1 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText10 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText11 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText12 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText13 As System.Windows.Forms.Label
+    Friend WithEvents CuText14 As System.Windows.Forms.Label
+    Friend WithEvents CuText2 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText3 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText4 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText5 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText6 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText7 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText8 As System.Windows.Forms.TextBox
+    Friend WithEvents CuText9 As System.Windows.Forms.TextBox
+    Friend WithEvents InfoButton1 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton10 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton2 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton3 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton4 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton5 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton6 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton7 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton8 As System.Windows.Forms.PictureBox
+    Friend WithEvents InfoButton9 As System.Windows.Forms.PictureBox
+    Friend WithEvents LV As System.Windows.Forms.ListView
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureName As System.Windows.Forms.PictureBox
+    Friend WithEvents SP As System.Windows.Forms.SplitContainer
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WaitView1 As System.Windows.Forms.PictureBox
+    Friend WithEvents WaitView2 As System.Windows.Forms.PictureBox
+    Friend WithEvents WaitView3 As System.Windows.Forms.PictureBox
+    Friend WithEvents translateButton2 As System.Windows.Forms.Button
+    Friend WithEvents 设置ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 软件更新ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class

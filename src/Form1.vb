@@ -39,8 +39,6 @@ Partial Public Class Form1
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
 
-    Private WithEvents BGW_Upload As System.ComponentModel.BackgroundWorker
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Adds the drop-shadow bit to the window class style so the borderless form gets a shadow.
         ' Class styles apply to every window of that class.
