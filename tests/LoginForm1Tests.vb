@@ -1,0 +1,19 @@
+' The forms share Module1's globals, so the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class LoginForm1Tests
+
+    <Fact>
+    Public Sub RightPasswordSetsSessionCodeAndUserId()
+        Flag = 1
+        Dim LF As New LoginForm1()
+        LF.Show()
+        LF.UsernameTextBox.Text = "demo"
+        LF.PasswordTextBox.Text = "demo123"
+        LF.OK.PerformClick()
+        Assert.Equal("1001", UserId)
+        Assert.Matches("^[0-9a-f]{32}$", SessionCode)
+        Assert.False(LF.Visible)
+    End Sub
+
+End Class
