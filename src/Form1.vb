@@ -70,6 +70,11 @@ Partial Public Class Form1
         CurDate = Now
     End Sub
 
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        bFormDragging = True
+        oPointClicked = New Point(e.X, e.Y)
+    End Sub
+
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If bFormDragging Then
             Dim s As Point = PointToScreen(New Point(e.X, e.Y))
@@ -121,11 +126,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
         Me.Show()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         ExitAPP()
     End Sub
 
@@ -156,14 +161,39 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ButtonSet_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSet_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoButton1.MouseEnter, InfoButton2.MouseEnter, InfoButton3.MouseEnter, InfoButton4.MouseEnter, InfoButton5.MouseEnter, InfoButton6.MouseEnter, InfoButton7.MouseEnter, InfoButton8.MouseEnter, InfoButton9.MouseEnter, InfoButton10.MouseEnter
         ' sender must be a PictureBox, or CType throws InvalidCastException.
         SetButtonBackground(CType(sender, PictureBox))
     End Sub
 
-    Private Sub ButtonSet_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ButtonSet_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoButton1.MouseLeave, InfoButton2.MouseLeave, InfoButton3.MouseLeave, InfoButton4.MouseLeave, InfoButton5.MouseLeave, InfoButton6.MouseLeave, InfoButton7.MouseLeave, InfoButton8.MouseLeave, InfoButton9.MouseLeave, InfoButton10.MouseLeave
         Dim b As PictureBox = CType(sender, PictureBox)
         b.BackgroundImage = Nothing
+    End Sub
+
+    Private Sub InfoTop1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoTop1.Click
+        ButtonSet_Click(InfoButton9, e)
+    End Sub
+
+    Private Sub InfoTop2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoTop2.Click
+        ContextMenuStrip2.Show(InfoTop2, New Point(0, InfoTop2.Height))
+    End Sub
+
+    Private Sub InfoTop3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoTop3.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub InfoTop4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoTop4.Click
+        ' Hides to the tray icon, whose menu shows the window again or exits.
+        Me.Hide()
+    End Sub
+
+    Private Sub InfoTop_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoTop1.MouseEnter, InfoTop2.MouseEnter, InfoTop3.MouseEnter, InfoTop4.MouseEnter
+        CType(sender, Button).BackColor = Color.SteelBlue
+    End Sub
+
+    Private Sub InfoTop_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoTop1.MouseLeave, InfoTop2.MouseLeave, InfoTop3.MouseLeave, InfoTop4.MouseLeave
+        CType(sender, Button).BackColor = Color.Transparent
     End Sub
 
 End Class

@@ -405,8 +405,8 @@ Module Module1
     Public Function GetNameFromPath(ByVal StrPath As String) As String
         Dim strs() As String
         Try
-            ' Only "\" separates folders. A path without one comes back whole.
-            strs = Split(StrPath, "\")
+            ' "\" and the platform's own separator part folders. A path without one comes back whole.
+            strs = Split(Replace(StrPath, IO.Path.DirectorySeparatorChar, "\"), "\")
             If UBound(strs) > -1 Then
                 Return strs(UBound(strs))
             Else

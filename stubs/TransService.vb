@@ -22,6 +22,8 @@ Module TransService
         a.Recharges.Add(New String() {"2026-11-01", "支付宝", "100"})
         a.Recharges.Add(New String() {"2026-11-15", "银行转账", "50"})
         a.Recharges.Add(New String() {"2026-12-01", "支付宝", "30"})
+        a.Recharges.Add(New String() {"2026-12-05", "微信", "20"})
+        a.Recharges.Add(New String() {"2026-12-12", "支付宝", "40"})
         a.Orders.Add(New String() {"欢迎使用翻译服务", "1", "result1.txt", "文件翻译 ", "请尽快", "2026-12-01", "10元"})
         a.Orders.Add(New String() {"呼和浩特市人民政府", "0", "", "牌匾内容 ", "", "2026-12-10", "5元"})
         Accounts.Add(a)
