@@ -5,12 +5,9 @@ Public Class LoginForm1Tests
 
     <Fact>
     Public Sub RightPasswordSetsSessionCodeAndUserId()
-        Flag = 1
-        Dim LF As New LoginForm1()
-        LF.Show()
-        LF.UsernameTextBox.Text = "demo"
-        LF.PasswordTextBox.Text = "demo123"
-        LF.OK.PerformClick()
+        UserId = Nothing
+        SessionCode = Nothing
+        Dim LF = SignIn()
         Assert.Equal("1001", UserId)
         Assert.Matches("^[0-9a-f]{32}$", SessionCode)
         Assert.False(LF.Visible)

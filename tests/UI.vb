@@ -11,15 +11,21 @@ Module UI
     Dim DialogSeen As New Dictionary(Of Form, Date)
     Const Hidden = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ' Signs in to the stand-in through LoginForm1 and opens the main window, as OK does.
-    Function OpenMain() As Form1
-        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+    ' Signs in to the stand-in's account through LoginForm1, as a re-login from Form1 does.
+    Function SignIn() As LoginForm1
         Flag = 1
         Dim LF As New LoginForm1()
         LF.Show()
         LF.UsernameTextBox.Text = "demo"
         LF.PasswordTextBox.Text = "demo123"
         LF.OK.PerformClick()
+        Return LF
+    End Function
+
+    ' Signs in and opens the main window, as OK does at the program's start.
+    Function OpenMain() As Form1
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        SignIn()
         SyncLock Shown
             Shown.Clear()
         End SyncLock
