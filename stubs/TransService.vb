@@ -17,7 +17,7 @@ Module TransService
     Dim Sessions As New Dictionary(Of String, Account)
     Dim Words As New Dictionary(Of String, String)
 
-    Sub Main(ByVal args() As String)
+    Sub Main()
         Dim a As New Account With {.Id = "1001", .Login = "demo", .Password = "demo123", .Level = "1", .Name = "巴特尔", .Dw = "呼和浩特翻译社", .Email = "demo@translation.example", .QQ = "10000001", .Tel = "13800000000", .Zj = "150100199001010011", .Add = "呼和浩特市新城区", .Rate = "5"}
         a.Recharges.Add(New String() {"2026-11-01", "支付宝", "100"})
         a.Recharges.Add(New String() {"2026-11-15", "银行转账", "50"})
@@ -33,7 +33,7 @@ Module TransService
         Next
 
         Dim listener As New HttpListener
-        listener.Prefixes.Add("http://*:" & If(args.Length > 0, args(0), "80") & "/")
+        listener.Prefixes.Add("http://*:80/")
         listener.Start()
         Console.WriteLine("TransService listening")
         Do
@@ -59,7 +59,7 @@ Module TransService
             Case "/PostTrans.php"
                 Reply(ctx, PostTrans(form("text"), form("type")), "text/html")
             Case "/News.php", "/UseHelp.php"
-                Reply(ctx, Page(path, form), "text/html")
+                Reply(ctx, Page(path), "text/html")
             Case "/home.png"
                 Dim bmp As New Bitmap(400, 260)
                 Dim g As Graphics = Graphics.FromImage(bmp)
@@ -184,7 +184,7 @@ Module TransService
         End Select
     End Function
 
-    Function Page(ByVal path As String, ByVal form As Specialized.NameValueCollection) As String
+    Function Page(ByVal path As String) As String
         Dim title As String = If(path = "/News.php", "新闻", "使用帮助")
         Dim text As String = If(path = "/News.php", "翻译服务共收到 " & Sessions.Count & " 次登录。", "登录后在左侧选择翻译种类，输入内容后点击翻译。")
         Return "<html><head><meta charset=""utf-8""><title>" & title & "</title></head><body><h2>" & title & "</h2><p>" & text & "</p><p>" & Format(Now, "yyyy-MM-dd HH:mm") & "</p></body></html>"
