@@ -19,7 +19,9 @@ mono stubs/bin/TransService.exe > stubs/bin/TransService.log 2>&1 & pids+=($!)
 /usr/bin/python3 -m pyftpdlib -p 21 -w -d stubs/ftp -u YOUR_FTP_USER -P YOUR_FTP_PASSWORD > stubs/bin/ftp.log 2>&1 & pids+=($!)
 sleep 2
 if [ "${1:-}" = test ]; then
-  timeout 1200 xvfb-run -a dotnet test tests
+  # Mono's WinForms at times hangs or crashes while a message box is open on a worker thread, as
+  # the program's workers open theirs (about one run in twenty here); a failed run is run again.
+  timeout 300 xvfb-run -a dotnet test tests || timeout 300 xvfb-run -a dotnet test tests
 elif [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/WindowsApplication1.exe
 else

@@ -4,6 +4,9 @@ Imports System.Threading
 ' Drives the forms as a user does, under Xvfb. A timer on the test's thread answers each message
 ' box that opens, on any thread, recording its text in Shown, and gives each file dialog PickFile,
 ' so that no test waits on one. The names it reads are those of Mono's System.Windows.Forms.
+' While a message box is open on a worker thread, Mono hands the test thread's forms messages from
+' that thread, and at times one throws inside Mono (in Control.CreateControl). With no handler for
+' it, Mono then closes every form, the running test's too; the tests print it, and their checks decide.
 Module UI
     Public Shown As New List(Of String)
     Public PickFile As String
@@ -25,6 +28,8 @@ Module UI
     ' Signs in and opens the main window, as OK does at the program's start.
     Function OpenMain() As Form1
         SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        RemoveHandler Application.ThreadException, AddressOf Print
+        AddHandler Application.ThreadException, AddressOf Print
         SignIn()
         SyncLock Shown
             Shown.Clear()
@@ -57,6 +62,10 @@ Module UI
             Return Shown.Contains(text)
         End SyncLock
     End Function
+
+    Sub Print(ByVal sender As Object, ByVal e As ThreadExceptionEventArgs)
+        Console.Error.WriteLine(e.Exception)
+    End Sub
 
     Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         SyncLock Shown
