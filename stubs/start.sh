@@ -20,7 +20,8 @@ mono stubs/bin/TransService.exe > stubs/bin/TransService.log 2>&1 & pids+=($!)
 sleep 2
 if [ "${1:-}" = test ]; then
   # Mono's WinForms at times hangs or crashes while a message box is open on a worker thread, as
-  # the program's workers open theirs (about one run in twenty here); a failed run is run again.
+  # the program's workers open theirs, and at times Xvfb's display can't be opened (together about
+  # one run in twenty here); a failed run is run again.
   timeout 300 xvfb-run -a dotnet test tests || timeout 300 xvfb-run -a dotnet test tests
 elif [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/WindowsApplication1.exe
