@@ -84,9 +84,9 @@ Module TransService
         Return Replace(Replace(If(s, ""), ",", "，"), "@", "＠")
     End Function
 
-    ' 5 yuan for each 20 characters, whitespace left out, as the order form counts them.
+    ' 5 yuan for each 20 characters, counted with the order form's own RCRegex.
     Function Price(ByVal text As String) As Integer
-        Dim n As Integer = RegularExpressions.Regex.Matches(text, "\S").Count
+        Dim n As Integer = New RCRegex().GetLength(text)
         Return If(n > 0, ((n - 1) \ 20 + 1) * 5, 0)
     End Function
 
