@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and the stand-ins in stubs/, starts the stand-ins, then runs the program on
-# $DISPLAY (under Xvfb when there is none), or with "test" runs the tests under Xvfb.
+# $DISPLAY (under Xvfb, with trayer's system tray, when there is none), or with "test" runs the
+# tests under Xvfb.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
@@ -26,5 +27,5 @@ if [ "${1:-}" = test ]; then
 elif [ -n "${DISPLAY:-}" ]; then
   mono src/bin/Debug/net48/WindowsApplication1.exe
 else
-  xvfb-run -a mono src/bin/Debug/net48/WindowsApplication1.exe
+  xvfb-run -a sh -c 'trayer --edge bottom --align right & sleep 1; exec mono src/bin/Debug/net48/WindowsApplication1.exe'
 fi
