@@ -139,4 +139,17 @@ Public Class Form1Tests
         Assert.StartsWith("Translation result", IO.File.ReadAllText(PickFile))
     End Sub
 
+    ' With a system tray there, Mono's end of the program ran the shown tray icon's finalizer, which hung or crashed.
+    <Fact>
+    Public Sub ExitFromTheTrayMenuEndsTheProgramWhileATrayIsThere()
+        Dim tray = Process.Start("trayer", "--edge bottom --align right")
+        Threading.Thread.Sleep(1000)
+        ' CodeBase, as xunit loads a shadow copy of this assembly, away from the program's.
+        Dim app = Process.Start("mono", """" & New Uri(GetType(UI).Assembly.CodeBase).LocalPath & """")
+        Dim ended As Boolean = app.WaitForExit(20000)
+        If Not ended Then app.Kill()
+        tray.Kill()
+        Assert.True(ended AndAlso app.ExitCode = 0)
+    End Sub
+
 End Class

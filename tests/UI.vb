@@ -42,6 +42,14 @@ Module UI
         Return F
     End Function
 
+    ' Run as its own process by the exit test: opens the main window and exits from the tray menu.
+    Sub Main()
+        Dim F = OpenMain()
+        Dim shown As Date = Now
+        WaitFor(Function() Now > shown.AddSeconds(2))
+        F.ToolStripMenuItem3.PerformClick()
+    End Sub
+
     Sub Click(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
