@@ -46,6 +46,8 @@ Public Class HttpClass
             Exit Function
 
         Catch ex As WebException
+            ' An error status still holds the connection until its response is closed.
+            If Not ex.Response Is Nothing Then ex.Response.Close()
             ' Only the exact HTTP 500 message is swapped for a localized one. Every other
             ' WebException message is returned verbatim.
             httpsend_get = Replace(ex.Message.ToString, "The remote server returned an error: (500) Internal Server Error.", "服务器出现故障无法连接")
@@ -113,6 +115,7 @@ Public Class HttpClass
             Exit Function
 
         Catch ex As WebException
+            If Not ex.Response Is Nothing Then ex.Response.Close()
             http_post = Replace(ex.Message.ToString, "The remote server returned an error: (500) Internal Server Error.", "服务器出现故障无法连接")
             Exit Function
         Catch ex As Exception
@@ -147,9 +150,8 @@ Public Class HttpClass
             Dim StrBuf As Byte()
             Dim enc As ASCIIEncoding = New ASCIIEncoding()
             StrBuf = enc.GetBytes(tmptext)
-            ' The body is the same URL-encoded text as in http_post; only the declared content
-            ' type differs.
-            httpWReq.ContentType = "multipart/form-data"
+            ' The body is the same URL-encoded text as in http_post, declared as such.
+            httpWReq.ContentType = "application/x-www-form-urlencoded"
             httpWReq.ContentLength = tmptext.Length
             Dim myrequeststream As Stream = httpWReq.GetRequestStream()
             myrequeststream.Write(StrBuf, 0, StrBuf.Length)
@@ -170,6 +172,7 @@ Public Class HttpClass
             Exit Function
 
         Catch ex As WebException
+            If Not ex.Response Is Nothing Then ex.Response.Close()
             http_postImage = Replace(ex.Message.ToString, "The remote server returned an error: (500) Internal Server Error.", "服务器出现故障无法连接")
             Exit Function
         Catch ex As Exception
@@ -189,7 +192,8 @@ Public Class HttpClass
             Dim myuri As Uri
             myuri = New Uri(geturl)
             Dim postString As String
-            postString = geturl
+            ' A GET request carries no body, so the text goes in the query string.
+            postString = geturl & "?" & URLEncoding(text)
             getText = text
             Dim BWR As WebRequest
             Dim BWRes As WebResponse
@@ -198,17 +202,6 @@ Public Class HttpClass
             httpWReq.KeepAlive = True
             httpWReq.Timeout = 3000000
             httpWReq.Method = "GET"
-
-            Dim tmptext As String
-            tmptext = URLEncoding(getText)
-            Dim StrBuf As Byte()
-            Dim enc As ASCIIEncoding = New ASCIIEncoding()
-            StrBuf = enc.GetBytes(tmptext)
-            httpWReq.ContentType = "application/x-www-form-urlencoded"
-            httpWReq.ContentLength = tmptext.Length
-            Dim myrequeststream As Stream = httpWReq.GetRequestStream()
-            myrequeststream.Write(StrBuf, 0, StrBuf.Length)
-            myrequeststream.Close()
 
             BWRes = httpWReq.GetResponse()
             httpWResp = BWRes
@@ -226,6 +219,7 @@ Public Class HttpClass
             Exit Function
 
         Catch ex As WebException
+            If Not ex.Response Is Nothing Then ex.Response.Close()
             http_get = Replace(ex.Message.ToString, "The remote server returned an error: (500) Internal Server Error.", "服务器出现故障无法连接")
             Exit Function
         Catch ex As Exception
@@ -301,7 +295,7 @@ Public Class HttpClass
         '-- Image file upload
         '-------------------------------------
         strHeader1.Append("--" & "7cf2a327f01ae" & vbCrLf)
-        strHeader1.Append("Content-Disposition: form-data; name=""imgFile""; imgFile=""" & strCaptchaFile & vbCrLf)
+        strHeader1.Append("Content-Disposition: form-data; name=""imgFile""; filename=""" & strCaptchaFile & """" & vbCrLf)
         strHeader1.Append("Content-Type: image/pjpeg" & vbCrLf)
         strHeader1.Append(vbCrLf)
 
@@ -311,11 +305,11 @@ Public Class HttpClass
         binaryReader.Close()
 
         headerBuffer14 = enc.GetBytes(strHeader1.ToString)
-        headerBuffer25 = enc.GetBytes(vbCrLf & "--" & "7cf2a327f01ae" & vbCrLf)
+        headerBuffer25 = enc.GetBytes(vbCrLf & "--" & "7cf2a327f01ae" & "--" & vbCrLf)
 
         ' Layout is header bytes, then image bytes, then trailer bytes, placed at the offsets used
         ' by the three copies below.
-        ReDim headerBuffer(headerBuffer14.Length + captchaBytes.Length + headerBuffer25.Length)
+        ReDim headerBuffer(headerBuffer14.Length + captchaBytes.Length + headerBuffer25.Length - 1)
         System.Buffer.BlockCopy(headerBuffer14, 0, headerBuffer, 0, headerBuffer14.Length)
         System.Buffer.BlockCopy(captchaBytes, 0, headerBuffer, headerBuffer14.Length, captchaBytes.Length)
         System.Buffer.BlockCopy(headerBuffer25, 0, headerBuffer, headerBuffer14.Length + captchaBytes.Length, headerBuffer25.Length)
@@ -381,14 +375,18 @@ Public Class HttpClass
     End Function
 
     ''' <summary>
-    ''' Every '%' with at least eight characters after it is taken as the start of a three-byte
-    ''' sequence of the form %XX%XX%XX. A '%' nearer the end is copied as is.
+    ''' An encoded single byte, %00 to %7F, is one character. Any other '%' with at least eight
+    ''' characters after it is taken as the start of a three-byte sequence of the form %XX%XX%XX.
+    ''' A '%' nearer the end is copied as is.
     ''' </summary>
     Function UTF2GB(ByVal UTFStr)
         Dim i, temp
         For i = 1 To Len(UTFStr)
             If Mid(UTFStr, i, 1) = "%" Then
-                If Len(UTFStr) >= i + 8 Then
+                If Mid(UTFStr, i + 1, 2) Like "[0-7][0-9A-Fa-f]" Then
+                    temp = temp & Chr(CInt("&H" & Mid(UTFStr, i + 1, 2)))
+                    i = i + 2
+                ElseIf Len(UTFStr) >= i + 8 Then
                     temp = temp & ConvChinese(Mid(UTFStr, i, 9))
                     ' Skipping 8 here, plus the loop's own step of 1, resumes right after the
                     ' 9-character run.
@@ -524,7 +522,7 @@ Public Class HttpClass
 
             Dim client As WebClient = New WebClient()
             client.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
-            client.UploadFile("www.files.example", Str_Filename)
+            client.UploadFile(Str_Path & GetNameFromPath(Str_Filename), Str_Filename)
             FtpUpLoad = ""
         Catch ex As Exception
             FtpUpLoad = ex.ToString
@@ -543,9 +541,9 @@ Public Class HttpClass
         Dim sPostStream As Stream
         ' The whole file is held in memory before the upload starts.
         strPostData = br.ReadBytes(fStream.Length)
-        sPostStream = client.OpenWrite(strURL, "POST")
 
         Try
+            sPostStream = client.OpenWrite(strURL, "POST")
             If sPostStream.CanWrite Then
                 sPostStream.Write(strPostData, 0, strPostData.Length)
             Else
@@ -555,7 +553,7 @@ Public Class HttpClass
         Catch ex As Exception
             MessageBox.Show("Upload file failure!", "Upload", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            sPostStream.Close()
+            If Not sPostStream Is Nothing Then sPostStream.Close()
             fStream.Close()
             br.Close()
         End Try
@@ -568,17 +566,19 @@ Public Class HttpClass
 
         Dim Rty As String = remoteFile
         Dim ftpRequest As FtpWebRequest
+        Dim theLocalStream As IO.FileStream = Nothing
+        Dim ftpResponse As FtpWebResponse = Nothing
         Try
 
             ' The local file is created or truncated before the request, so a failed download
             ' leaves it empty or partial.
-            Dim theLocalStream As New IO.FileStream(localFile, System.IO.FileMode.Create)
+            theLocalStream = New IO.FileStream(localFile, System.IO.FileMode.Create)
             ftpRequest = CType(WebRequest.Create(New Uri(Rty)), FtpWebRequest)
             ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
             ftpRequest.UseBinary = True
             ftpRequest.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
 
-            Dim ftpResponse As FtpWebResponse = CType(ftpRequest.GetResponse(), FtpWebResponse)
+            ftpResponse = CType(ftpRequest.GetResponse(), FtpWebResponse)
             Dim theStream As IO.Stream = ftpResponse.GetResponseStream()
             Dim theLength As Long = ftpResponse.ContentLength
             Dim bufferSize As Integer = 2048
@@ -595,6 +595,8 @@ Public Class HttpClass
             ftpResponse.Close()
 
         Catch ex As Exception
+            If Not theLocalStream Is Nothing Then theLocalStream.Close()
+            If Not ftpResponse Is Nothing Then ftpResponse.Close()
             MsgBox("Download Error --> " & ex.ToString())
         End Try
     End Sub
@@ -629,6 +631,8 @@ Public Class HttpClass
             FS.Close()
             mUpolad = "上传成功"
         Catch ex As Exception
+            FS.Close()
+            reqFtp.Abort()
             mUpolad = "Upload Error --> " & ex.ToString()
         End Try
     End Function

@@ -51,7 +51,7 @@ Module TransService
     Sub Handle(ByVal ctx As HttpListenerContext)
         Dim path As String = ctx.Request.Url.AbsolutePath
         Dim body As String = New IO.StreamReader(ctx.Request.InputStream, Encoding.UTF8).ReadToEnd()
-        Dim form = HttpUtility.ParseQueryString(body, Encoding.UTF8)
+        Dim form = HttpUtility.ParseQueryString(If(body = "", ctx.Request.Url.Query.TrimStart("?"c), body), Encoding.UTF8)
         Console.WriteLine(ctx.Request.HttpMethod & " " & path & " " & body)
         Select Case path
             Case "/GetUser.php"
