@@ -256,13 +256,21 @@ Module Module1
         curLoc = length
         lastLoc = 0
         For i = 1 To 999
-            If Str(curLoc) = " " Then
-                StrOutput = StrOutput & Mid(StrNew, lastLoc, length) & vbCrLf
-            ElseIf Str(curLoc + 1) = " " Then
-                StrOutput = StrOutput & Mid(StrNew, lastLoc, length + 1) & vbCrLf
+            ' The rest fits on one line.
+            If curLoc + 1 >= StrNew.Length Then
+                StrOutput = StrOutput & Mid(StrNew, lastLoc + 1) & vbCrLf
+                Exit For
+            End If
+            If StrNew(curLoc) = " " Then
+                StrOutput = StrOutput & Mid(StrNew, lastLoc + 1, length) & vbCrLf
+            ElseIf StrNew(curLoc + 1) = " " Then
+                StrOutput = StrOutput & Mid(StrNew, lastLoc + 1, length + 1) & vbCrLf
+                curLoc = curLoc + 1
             Else
-                curLoc = findForwardSpace2(Str, curLoc)
-                StrOutput = StrOutput & Mid(StrNew, lastLoc, curLoc - lastLoc) & vbCrLf
+                curLoc = findForwardSpace2(StrNew, curLoc)
+                ' A word longer than the line is cut at the line's end.
+                If curLoc <= lastLoc Then curLoc = lastLoc + length
+                StrOutput = StrOutput & Mid(StrNew, lastLoc + 1, curLoc - lastLoc) & vbCrLf
             End If
             If curLoc = -1 Then Exit For
             lastLoc = curLoc
@@ -276,8 +284,8 @@ Module Module1
         Dim bFind As Boolean
         Try
             If CurLoc >= Str.Length Then Return -1
-            ' Walks back from CurLoc to the nearest space at or before it.
-            While Str(CurLoc) <> " "
+            ' Walks back from CurLoc to the nearest space at or before it, or to the start.
+            While CurLoc > 0 AndAlso Str(CurLoc) <> " "
                 CurLoc = CurLoc - 1
             End While
             Return CurLoc
@@ -332,9 +340,11 @@ Module Module1
 
             If bDrop = False Then
 
-                While Str(iStart + length1 - 1) <> " "
+                While length1 > 0 AndAlso Str(iStart + length1 - 1) <> " "
                     length1 = length1 - 1
                 End While
+                ' A word longer than the window is cut at the window's end.
+                If length1 = 0 Then length1 = length
 
             End If
             Return length1
@@ -365,6 +375,10 @@ Module Module1
 
             g.DrawString(strs(i), fnt, brush, 0, -22 * (i + 1))
         Next
+        g.Dispose()
+        fnt.Dispose()
+        brush.Dispose()
+        sf.Dispose()
     End Sub
 
     Public Sub DrawStringNameInContext(ByVal cBox As Control, ByVal Str As String)
@@ -384,6 +398,10 @@ Module Module1
 
             g.DrawString(strs(i), fnt, brush, 0, -22 * (i + 1))
         Next
+        g.Dispose()
+        fnt.Dispose()
+        brush.Dispose()
+        sf.Dispose()
     End Sub
     ''' <summary>
     ''' Reverses the order of the pieces and appends the separator after every one, the last

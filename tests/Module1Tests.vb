@@ -50,6 +50,14 @@ Public Class Module1Tests
         Assert.Equal("hello " & vbCrLf & "world " & vbCrLf & "foo" & vbCrLf, DecodeSer("hello world foo", 8))
         Assert.Equal("short", DecodeSer("short", 8))
         Assert.Equal("", DecodeSer(Nothing, 8))
+        ' A word longer than the line.
+        Assert.Equal("abcd" & vbCrLf & "efgh" & vbCrLf & "ij " & vbCrLf & "kl" & vbCrLf, DecodeSer("abcdefghij kl", 5))
+    End Sub
+
+    <Fact>
+    Public Sub DecodeSer2WrapsAtSpacesAroundTheWidth()
+        Assert.Equal("hello" & vbCrLf & " world" & vbCrLf & " foo" & vbCrLf, DecodeSer2("hello world foo", 5))
+        Assert.Equal("abcd" & vbCrLf & "efgh" & vbCrLf & "ij kl" & vbCrLf, DecodeSer2("abcdefghij kl", 4))
     End Sub
 
     <Fact>
