@@ -54,10 +54,11 @@ Partial Public Class Form1
         CuList.Add(CuText7)
         CuList.Add(CuText8)
         CuList.Add(CuText9)
+        CuList.Add(CuText10)
+        CuList.Add(CuText11)
         CuList.Add(CuText12)
         CuList.Add(CuText13)
         CuList.Add(CuText14)
-        CuList.Add(CuText12)
         ComboBox1.SelectedIndex = 0
         ' Without this, CancelAsync on BGW5 throws InvalidOperationException.
         BGW5.WorkerSupportsCancellation = True

@@ -117,7 +117,7 @@ Module TransService
         Dim sb As New StringBuilder
         Select Case form("function")
             Case "get"
-                Return String.Join(";", New String() {acc.Id, acc.Login, acc.Level, acc.Name, acc.Dw, acc.Email, acc.QQ, acc.Tel, acc.Zj, acc.Add, CStr(Balance(acc)), acc.Name, acc.Add, acc.Rate})
+                Return String.Join(";", New String() {acc.Id, acc.Login, acc.Level, acc.Name, acc.Dw, acc.Email, acc.QQ, acc.Tel, acc.Zj, acc.Password, acc.Password, acc.Add, CStr(Balance(acc)), acc.Name, acc.Rate})
             Case "set"
                 acc.Name = form("name") : acc.Dw = form("Dw") : acc.Email = form("email") : acc.QQ = form("qq")
                 acc.Tel = form("tel") : acc.Zj = form("Zj") : acc.Add = form("Add")

@@ -52,9 +52,12 @@ Public Class Form1Tests
         Dim F = OpenMain()
         Click(F.InfoButton9)
         Assert.True(WaitFor(Function() F.CuText2.Text = "demo" AndAlso F.CuText14.Text <> ""))
+        Assert.Equal("demo123", F.CuText10.Text)
+        Assert.Equal("demo123", F.CuText11.Text)
         Dim qq As String = CStr(Now.Ticks Mod 100000000)
         F.CuText7.Text = qq
         F.CuText5.Text = "草原翻译社"
+        F.CuText6.Text = "demo+" & qq & "@translation.example"
         Click(F.Button1)
         Assert.True(WaitFor(Function() Saw("资料修改成功")))
         Click(F.InfoButton8)
@@ -62,6 +65,7 @@ Public Class Form1Tests
         F.CuText5.Text = ""
         Click(F.InfoButton9)
         Assert.True(WaitFor(Function() F.CuText7.Text = qq AndAlso F.CuText5.Text = "草原翻译社"))
+        Assert.Equal("demo+" & qq & "@translation.example", F.CuText6.Text)
     End Sub
 
     <Fact>
@@ -71,6 +75,9 @@ Public Class Form1Tests
         For i As Integer = 1 To 10
             SubmitOrder(F, "订单" & i)
         Next
+        ' The member centre lists finished orders only; the records list all of them again.
+        Click(F.InfoButton9)
+        Assert.True(WaitFor(Function() F.LV.Items.Count > 0))
         OpenRecords(F)
         Assert.Equal(10, F.DLV.Items.Count)
         Dim total As String = Split(F.PPT2.Text, "/")(1)
