@@ -42,7 +42,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Adds the drop-shadow bit to the window class style so the borderless form gets a shadow.
         ' Class styles apply to every window of that class.
-        SetClassLong(Me.Handle, GCL_STYLE, (GetClassLong(Me.Handle, GCL_STYLE) Or CS_DropSHADOW))
+        SetClassLong(Me.Handle, GCL_STYLE, (GetClassLong(Me.Handle, GCL_STYLE) Or CS_DROPSHADOW))
         Dim bfont As New Font("Menksoft2007", 11, FontStyle.Regular)
         ' The order of these adds sets which reply field each control shows in GetUserInfo.
         CuList.Add(CuText1)

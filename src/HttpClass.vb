@@ -248,9 +248,9 @@ Public Class HttpClass
         Dim enc As UTF8Encoding = New UTF8Encoding
         Dim binaryReader As BinaryReader
         Dim captchaBytes() As Byte
-        Dim headerBuffer14 As Byte()
-        Dim headerBuffer25 As Byte()
-        Dim headerBuffer As Byte()
+        Dim headerBytes As Byte()
+        Dim trailerBytes As Byte()
+        Dim postBytes As Byte()
         Dim i As Integer
         Dim chunkSize As Integer
         Dim bytesWritten As Integer
@@ -304,32 +304,32 @@ Public Class HttpClass
         captchaBytes = binaryReader.ReadBytes(CInt(binaryReader.BaseStream.Length))
         binaryReader.Close()
 
-        headerBuffer14 = enc.GetBytes(strHeader1.ToString)
-        headerBuffer25 = enc.GetBytes(vbCrLf & "--" & "7cf2a327f01ae" & "--" & vbCrLf)
+        headerBytes = enc.GetBytes(strHeader1.ToString)
+        trailerBytes = enc.GetBytes(vbCrLf & "--" & "7cf2a327f01ae" & "--" & vbCrLf)
 
         ' Layout is header bytes, then image bytes, then trailer bytes, placed at the offsets used
         ' by the three copies below.
-        ReDim headerBuffer(headerBuffer14.Length + captchaBytes.Length + headerBuffer25.Length - 1)
-        System.Buffer.BlockCopy(headerBuffer14, 0, headerBuffer, 0, headerBuffer14.Length)
-        System.Buffer.BlockCopy(captchaBytes, 0, headerBuffer, headerBuffer14.Length, captchaBytes.Length)
-        System.Buffer.BlockCopy(headerBuffer25, 0, headerBuffer, headerBuffer14.Length + captchaBytes.Length, headerBuffer25.Length)
+        ReDim postBytes(headerBytes.Length + captchaBytes.Length + trailerBytes.Length - 1)
+        System.Buffer.BlockCopy(headerBytes, 0, postBytes, 0, headerBytes.Length)
+        System.Buffer.BlockCopy(captchaBytes, 0, postBytes, headerBytes.Length, captchaBytes.Length)
+        System.Buffer.BlockCopy(trailerBytes, 0, postBytes, headerBytes.Length + captchaBytes.Length, trailerBytes.Length)
 
 
-        hwrq.ContentLength = headerBuffer.Length
+        hwrq.ContentLength = postBytes.Length
         PostStream = hwrq.GetRequestStream()
 
         ' The chunk size is 1% of the body, but never less than 51200 bytes. For a 1 MB body,
         ' 10485.76 is below the floor, so 51200 is used. For a 10 MB body, CInt(104857.6) gives
         ' 104858.
-        chunkSize = CInt(System.Math.Max(headerBuffer.Length / 100, 51200))
+        chunkSize = CInt(System.Math.Max(postBytes.Length / 100, 51200))
         bytesWritten = 0
 
         ' i starts at 0 as the VB default for Integer. Min trims the last chunk so the write never
         ' runs past the buffer.
-        While i < headerBuffer.Length
-            chunkLength = System.Math.Min(chunkSize, headerBuffer.Length - i)
+        While i < postBytes.Length
+            chunkLength = System.Math.Min(chunkSize, postBytes.Length - i)
             bytesWritten = bytesWritten + chunkLength
-            PostStream.Write(headerBuffer, i, chunkLength)
+            PostStream.Write(postBytes, i, chunkLength)
             i = i + chunkSize
         End While
 
@@ -605,7 +605,7 @@ Public Class HttpClass
     ''' The remote path is ftpURI followed directly by the file name, so ftpURI must end with a path
     ''' separator.
     ''' </summary>
-    Public Function mUpolad(ByVal ftpURI As String, ByVal filename As String) As String
+    Public Function mUpload(ByVal ftpURI As String, ByVal filename As String) As String
         Dim UPFI As New FileInfo(filename) '设置要上传的文件
         Dim uriText As String = ftpURI & UPFI.Name
         Dim reqFtp As FtpWebRequest = CType(WebRequest.Create(New Uri(uriText)), FtpWebRequest)
@@ -629,15 +629,15 @@ Public Class HttpClass
             End While
             RS.Close()
             FS.Close()
-            mUpolad = "上传成功"
+            mUpload = "上传成功"
         Catch ex As Exception
             FS.Close()
             reqFtp.Abort()
-            mUpolad = "Upload Error --> " & ex.ToString()
+            mUpload = "Upload Error --> " & ex.ToString()
         End Try
     End Function
 
-    Public Function mUpolad2(ByVal ftpURI As String, ByVal filename As String) As String
+    Public Function mUpload2(ByVal ftpURI As String, ByVal filename As String) As String
         Dim Req As FtpWebRequest
         Dim Strm2 As System.IO.Stream
         Dim FUI As System.Net.WebClient = New System.Net.WebClient
@@ -651,9 +651,9 @@ Public Class HttpClass
         Dim contentLen As Integer
         Dim FS As FileStream = UPFI.OpenRead '把文件读成IO流 '上传
         Try
-            mUpolad2 = "上传成功"
+            mUpload2 = "上传成功"
         Catch ex As Exception
-            mUpolad2 = "Upload Error --> " & ex.ToString()
+            mUpload2 = "Upload Error --> " & ex.ToString()
         End Try
     End Function
 End Class

@@ -407,7 +407,7 @@ Module Module1
     ''' Reverses the order of the pieces and appends the separator after every one, the last
     ''' included. For example, "a|b" with "|" gives "b|a|".
     ''' </summary>
-    Public Function RevenString(ByVal Str As String, Optional ByVal StrSplit As String = vbCrLf)
+    Public Function ReverseString(ByVal Str As String, Optional ByVal StrSplit As String = vbCrLf)
         Dim i As Integer
         Dim StrOutput As String = ""
         Dim strs() As String

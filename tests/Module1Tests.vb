@@ -62,8 +62,8 @@ Public Class Module1Tests
 
     <Fact>
     Public Sub RevenStringReversesThePieces()
-        Assert.Equal("b|a|", RevenString("a|b", "|"))
-        Assert.Equal("c" & vbCrLf & "b" & vbCrLf & "a" & vbCrLf, RevenString("a" & vbCrLf & "b" & vbCrLf & "c"))
+        Assert.Equal("b|a|", ReverseString("a|b", "|"))
+        Assert.Equal("c" & vbCrLf & "b" & vbCrLf & "a" & vbCrLf, ReverseString("a" & vbCrLf & "b" & vbCrLf & "c"))
     End Sub
 
     <Fact>
