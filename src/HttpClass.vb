@@ -13,15 +13,10 @@ Public Class HttpClass
         Try
             Dim httpWReq As HttpWebRequest
             Dim httpWResp As HttpWebResponse
-            Dim statusCode As Int32
             Dim sm As Stream
-            Dim myuri As Uri
-            myuri = New Uri(geturl)
-            Dim postString As String
-            postString = geturl
             Dim BWR As WebRequest
             Dim BWRes As WebResponse
-            BWR = HttpWebRequest.Create(postString)
+            BWR = HttpWebRequest.Create(geturl)
             httpWReq = DirectCast(BWR, HttpWebRequest)
             httpWReq.KeepAlive = True
             ' 300000 ms is 5 minutes.
@@ -29,16 +24,11 @@ Public Class HttpClass
             httpWReq.Method = "GET"
             BWRes = httpWReq.GetResponse()
             httpWResp = DirectCast(BWRes, HttpWebResponse)
-            statusCode = httpWResp.StatusCode
-            httpWReq = DirectCast(BWR, HttpWebRequest)
-            httpWResp = DirectCast(BWRes, HttpWebResponse)
             sm = httpWResp.GetResponseStream()
             ' The reply is decoded with the system ANSI code page, so the server must answer in
             ' that code page.
             Dim SR2 As New StreamReader(sm, System.Text.Encoding.Default)
-            Dim myHttpLogReader As String
-            myHttpLogReader = SR2.ReadToEnd()
-            httpsend_get = myHttpLogReader
+            httpsend_get = SR2.ReadToEnd()
             SR2.Close()
             sm.Close()
             BWRes.Close()
@@ -66,19 +56,12 @@ Public Class HttpClass
     Public Function http_post(ByVal geturl As String, ByVal text As String) As String
         Try
             'Post数据到URL
-            Dim getText As String
             Dim httpWReq As HttpWebRequest
             Dim httpWResp As HttpWebResponse
-            Dim statusCode As Int32
             Dim sm As Stream
-            Dim myuri As Uri
-            myuri = New Uri(geturl)
-            Dim postString As String
-            postString = geturl
-            getText = text
             Dim BWR As WebRequest
             Dim BWRes As WebResponse
-            BWR = HttpWebRequest.Create(postString)
+            BWR = HttpWebRequest.Create(geturl)
             httpWReq = BWR
             httpWReq.KeepAlive = True
             ' 3000000 ms is 50 minutes, ten times the timeout in httpsend_get.
@@ -87,7 +70,7 @@ Public Class HttpClass
 
 
             Dim tmptext As String
-            tmptext = URLEncoding(getText)
+            tmptext = URLEncoding(text)
             Dim StrBuf As Byte()
             Dim enc As ASCIIEncoding = New ASCIIEncoding()
             StrBuf = enc.GetBytes(tmptext)
@@ -101,13 +84,9 @@ Public Class HttpClass
 
             BWRes = httpWReq.GetResponse()
             httpWResp = BWRes
-            statusCode = httpWResp.StatusCode
-            httpWResp = BWRes
             sm = httpWResp.GetResponseStream()
             Dim SR2 As New StreamReader(sm, System.Text.Encoding.Default)
-            Dim myHttpLogReader As String
-            myHttpLogReader = SR2.ReadToEnd()
-            http_post = myHttpLogReader
+            http_post = SR2.ReadToEnd()
             SR2.Close()
             sm.Close()
             BWRes.Close()
@@ -126,19 +105,12 @@ Public Class HttpClass
     Public Function http_postImage(ByVal geturl As String, ByVal text As String) As String
         Try
             'PostImage数据到URL
-            Dim getText As String
             Dim httpWReq As HttpWebRequest
             Dim httpWResp As HttpWebResponse
-            Dim statusCode As Int32
             Dim sm As Stream
-            Dim myuri As Uri
-            myuri = New Uri(geturl)
-            Dim postString As String
-            postString = geturl
-            getText = text
             Dim BWR As WebRequest
             Dim BWRes As WebResponse
-            BWR = HttpWebRequest.Create(postString)
+            BWR = HttpWebRequest.Create(geturl)
             httpWReq = BWR
           
             httpWReq.KeepAlive = True
@@ -146,7 +118,7 @@ Public Class HttpClass
             httpWReq.Method = "POST"
 
             Dim tmptext As String
-            tmptext = URLEncoding(getText)
+            tmptext = URLEncoding(text)
             Dim StrBuf As Byte()
             Dim enc As ASCIIEncoding = New ASCIIEncoding()
             StrBuf = enc.GetBytes(tmptext)
@@ -158,13 +130,9 @@ Public Class HttpClass
             myrequeststream.Close()
             BWRes = httpWReq.GetResponse()
             httpWResp = BWRes
-            statusCode = httpWResp.StatusCode
-            httpWResp = BWRes
             sm = httpWResp.GetResponseStream()
             Dim SR2 As New StreamReader(sm, System.Text.Encoding.Default)
-            Dim myHttpLogReader As String
-            myHttpLogReader = SR2.ReadToEnd()
-            http_postImage = myHttpLogReader
+            http_postImage = SR2.ReadToEnd()
             SR2.Close()
             sm.Close()
             BWRes.Close()
@@ -184,17 +152,12 @@ Public Class HttpClass
 
     Public Function http_get(ByVal geturl As String, ByVal text As String) As String
         Try
-            Dim getText As String
             Dim httpWReq As HttpWebRequest
             Dim httpWResp As HttpWebResponse
-            Dim statusCode As Int32
             Dim sm As Stream
-            Dim myuri As Uri
-            myuri = New Uri(geturl)
             Dim postString As String
             ' A GET request carries no body, so the text goes in the query string.
             postString = geturl & "?" & URLEncoding(text)
-            getText = text
             Dim BWR As WebRequest
             Dim BWRes As WebResponse
             BWR = HttpWebRequest.Create(postString)
@@ -205,13 +168,9 @@ Public Class HttpClass
 
             BWRes = httpWReq.GetResponse()
             httpWResp = BWRes
-            statusCode = httpWResp.StatusCode
-            httpWResp = BWRes
             sm = httpWResp.GetResponseStream()
             Dim SR2 As New StreamReader(sm, System.Text.Encoding.Default)
-            Dim myHttpLogReader As String
-            myHttpLogReader = SR2.ReadToEnd()
-            http_get = myHttpLogReader
+            http_get = SR2.ReadToEnd()
             SR2.Close()
             sm.Close()
             BWRes.Close()
@@ -253,7 +212,6 @@ Public Class HttpClass
         Dim postBytes As Byte()
         Dim i As Integer
         Dim chunkSize As Integer
-        Dim bytesWritten As Integer
         Dim chunkLength As Integer
         Dim strHeader1 As StringBuilder = New StringBuilder
         Dim hwrq As HttpWebRequest
@@ -322,13 +280,11 @@ Public Class HttpClass
         ' 10485.76 is below the floor, so 51200 is used. For a 10 MB body, CInt(104857.6) gives
         ' 104858.
         chunkSize = CInt(System.Math.Max(postBytes.Length / 100, 51200))
-        bytesWritten = 0
 
         ' i starts at 0 as the VB default for Integer. Min trims the last chunk so the write never
         ' runs past the buffer.
         While i < postBytes.Length
             chunkLength = System.Math.Min(chunkSize, postBytes.Length - i)
-            bytesWritten = bytesWritten + chunkLength
             PostStream.Write(postBytes, i, chunkLength)
             i = i + chunkSize
         End While
@@ -564,7 +520,6 @@ Public Class HttpClass
 
     Public Sub getFileFromFTP(ByVal localFile As String, ByVal remoteFile As String)
 
-        Dim Rty As String = remoteFile
         Dim ftpRequest As FtpWebRequest
         Dim theLocalStream As IO.FileStream = Nothing
         Dim ftpResponse As FtpWebResponse = Nothing
@@ -573,14 +528,13 @@ Public Class HttpClass
             ' The local file is created or truncated before the request, so a failed download
             ' leaves it empty or partial.
             theLocalStream = New IO.FileStream(localFile, System.IO.FileMode.Create)
-            ftpRequest = CType(WebRequest.Create(New Uri(Rty)), FtpWebRequest)
+            ftpRequest = CType(WebRequest.Create(New Uri(remoteFile)), FtpWebRequest)
             ftpRequest.Method = WebRequestMethods.Ftp.DownloadFile
             ftpRequest.UseBinary = True
             ftpRequest.Credentials = New NetworkCredential("YOUR_FTP_USER", "YOUR_FTP_PASSWORD")
 
             ftpResponse = CType(ftpRequest.GetResponse(), FtpWebResponse)
             Dim theStream As IO.Stream = ftpResponse.GetResponseStream()
-            Dim theLength As Long = ftpResponse.ContentLength
             Dim bufferSize As Integer = 2048
             ' The array holds bufferSize + 1 bytes, but each read asks for at most bufferSize.
             Dim theBuffer As Byte() = New [Byte](bufferSize) {}
@@ -638,7 +592,6 @@ Public Class HttpClass
     End Function
 
     Public Function mUpload2(ByVal ftpURI As String, ByVal filename As String) As String
-        Dim Req As FtpWebRequest
         Dim Strm2 As System.IO.Stream
         Dim FUI As System.Net.WebClient = New System.Net.WebClient
         Dim UPFI As FileInfo = New FileInfo(filename) '设置要上传的文件
@@ -648,7 +601,6 @@ Public Class HttpClass
 
         Dim bufferLength As Integer = 2048
         Dim btArray(bufferLength) As Byte
-        Dim contentLen As Integer
         Dim FS As FileStream = UPFI.OpenRead '把文件读成IO流 '上传
         Try
             mUpload2 = "上传成功"
