@@ -43,7 +43,6 @@ Partial Public Class Form1
         ' Adds the drop-shadow bit to the window class style so the borderless form gets a shadow.
         ' Class styles apply to every window of that class.
         SetClassLong(Me.Handle, GCL_STYLE, (GetClassLong(Me.Handle, GCL_STYLE) Or CS_DROPSHADOW))
-        Dim bfont As New Font("Menksoft2007", 11, FontStyle.Regular)
         ' The order of these adds sets which reply field each control shows in GetUserInfo.
         CuList.Add(CuText1)
         CuList.Add(CuText2)

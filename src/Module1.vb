@@ -241,13 +241,8 @@ Module Module1
     Public Function DecodeSer2(ByVal Str As String, ByVal length As Integer) As String
         Dim i As Integer
         Dim StrOutput As String = ""
-        Dim LastSpace As Long = 0
-        Dim j As Integer = 0
-        Dim TotalLength As Integer
         Dim StrNew As String
-        Dim curIdx As Long = 0
         Dim curLoc As Long
-        Dim lastIdx As Long
         Dim lastLoc As Integer
         If IsNothing(Str) Then Return ""
         ' Text shorter than the width comes back unchanged, without a trailing line break.
@@ -279,9 +274,6 @@ Module Module1
         Return StrOutput
     End Function
     Public Function findForwardSpace2(ByRef Str As String, ByVal CurLoc As Long) As Long
-        Dim L1 As Long
-        Dim j As Integer, i As Integer
-        Dim bFind As Boolean
         Try
             If CurLoc >= Str.Length Then Return -1
             ' Walks back from CurLoc to the nearest space at or before it, or to the start.
@@ -297,13 +289,9 @@ Module Module1
     Public Function DecodeSer(ByVal Str As String, ByVal length As Integer) As String
         Dim i As Integer
         Dim StrOutput As String = ""
-        Dim LastSpace As Long = 0
-        Dim j As Integer = 0
-        Dim TotalLength As Integer
         Dim StrNew As String
         Dim curIdx As Long = 0
         Dim curLoc As Long
-        Dim lastIdx As Long
 
         If IsNothing(Str) Then Return ""
         If Str.Length < length Then Return Str
@@ -313,7 +301,7 @@ Module Module1
 
             ' findForwardSpace is given length - 1, so each line holds at most length - 1
             ' characters and ends at a space. With length 10 the window is 9 characters.
-            curLoc = CType(findForwardSpace(StrNew, curIdx, length - 1), Integer)
+            curLoc = findForwardSpace(StrNew, curIdx, length - 1)
             If curLoc = -1 Then Exit For
             ' Every line, including the last, ends with vbCrLf. Output stops after 999 lines.
             StrOutput = StrOutput & StrNew.Substring(curIdx, curLoc) & vbCrLf
@@ -323,7 +311,6 @@ Module Module1
     End Function
 
     Public Function findForwardSpace(ByVal Str As String, ByVal iStart As Long, ByVal length As Long) As Long
-        Dim i As Integer
         Dim bDrop As Boolean
         Dim length1 As Integer
         Try
