@@ -61,7 +61,7 @@ Public Class Module1Tests
     End Sub
 
     <Fact>
-    Public Sub RevenStringReversesThePieces()
+    Public Sub ReverseStringReversesThePieces()
         Assert.Equal("b|a|", ReverseString("a|b", "|"))
         Assert.Equal("c" & vbCrLf & "b" & vbCrLf & "a" & vbCrLf, ReverseString("a" & vbCrLf & "b" & vbCrLf & "c"))
     End Sub
